@@ -95,18 +95,18 @@ Public Class JobTests
         serializer.Serialize(text, Filled())
         Dim back As GalmeRexVipDS = CType(serializer.Deserialize(New StringReader(text.ToString())), GalmeRexVipDS)
         AssertSameRows(back)
-        ' The schema providers give what XmlSerializer's schema export takes: a schema that the saved rows validate against.
+        ' The XmlSchemaProvider methods each give a schema that the saved rows validate against.
         Dim dataSetSchemas As New Xml.Schema.XmlSchemaSet()
         GalmeRexVipDS.GetTypedDataSetSchema(dataSetSchemas)
         Dim tableSchemas As New Xml.Schema.XmlSchemaSet()
         Dim tableType = GalmeRexVipDS.CVTableDataTable.GetTypedTableSchema(tableSchemas)
         Assert.Equal("CVTableDataTable", tableType.Attributes.Cast(Of Xml.Schema.XmlSchemaAttribute)().Last().FixedValue)
+        Dim rows As New StringWriter()
+        Filled().WriteXml(rows)
         For Each schemas As Xml.Schema.XmlSchemaSet In {dataSetSchemas, tableSchemas}
             Dim settings As New Xml.XmlReaderSettings() With {.ValidationType = Xml.ValidationType.Schema, .Schemas = schemas,
                 .ValidationFlags = Xml.Schema.XmlSchemaValidationFlags.ReportValidationWarnings}
             AddHandler settings.ValidationEventHandler, Sub(sender, e) Throw e.Exception
-            Dim rows As New StringWriter()
-            Filled().WriteXml(rows)
             Using reader = Xml.XmlReader.Create(New StringReader(rows.ToString()), settings)
                 While reader.Read() : End While
             End Using
